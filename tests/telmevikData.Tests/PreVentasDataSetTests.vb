@@ -2,10 +2,15 @@ Public Class PreVentasDataSetTests
 
     Private Shared ReadOnly Fecha As New Date(2026, 12, 1, 10, 30, 0)
 
+    ' A pre-sale with every field set.
+    Private Shared Function AddFullRow(table As PreVentasDataSet.PreVentasDataTable) As PreVentasDataSet.PreVentasRow
+        Return table.AddPreVentasRow(Guid.NewGuid(), Guid.NewGuid(), Guid.NewGuid(), 3, 2, 9.5D, Fecha, "PC1", "op1")
+    End Function
+
     ' Two pre-sales: one with every field set, one with only the required ones.
     Private Shared Function Sample() As PreVentasDataSet
         Dim ds As New PreVentasDataSet()
-        ds.PreVentas.AddPreVentasRow(Guid.NewGuid(), Guid.NewGuid(), Guid.NewGuid(), 3, 2, 9.5D, Fecha, "PC1", "op1")
+        AddFullRow(ds.PreVentas)
         Dim row = ds.PreVentas.NewPreVentasRow()
         row.Id = Guid.NewGuid()
         row.Cliente_Id = Guid.NewGuid()
@@ -142,7 +147,7 @@ Public Class PreVentasDataSetTests
         AddHandler table.PreVentasRowDeleting, Sub(s, e) seen.Add(("Deleting", e.Action, e.Row))
         AddHandler table.PreVentasRowDeleted, Sub(s, e) seen.Add(("Deleted", e.Action, e.Row))
 
-        Dim row = table.AddPreVentasRow(Guid.NewGuid(), Guid.NewGuid(), Guid.NewGuid(), 3, 2, 9.5D, Fecha, "PC1", "op1")
+        Dim row = AddFullRow(table)
         row.Cantidad = 4
         row.Delete()
         Assert.Equal({("Changing", DataRowAction.Add, row), ("Changed", DataRowAction.Add, row),
@@ -158,12 +163,12 @@ Public Class PreVentasDataSetTests
         Assert.Equal(SchemaSerializationMode.ExcludeSchema, copy.SchemaSerializationMode)
         Assert.Same(copy.Tables("PreVentas"), copy.PreVentas)
         Assert.Equal(0, copy.PreVentas.Count)
-        Dim row = copy.PreVentas.AddPreVentasRow(Guid.NewGuid(), Guid.NewGuid(), Guid.NewGuid(), 3, 2, 9.5D, Fecha, "PC1", "op1")
+        Dim row = AddFullRow(copy.PreVentas)
         Assert.Same(row, copy.PreVentas.FindById(row.Id))
 
         Dim table = Assert.IsType(Of PreVentasDataSet.PreVentasDataTable)(ds.PreVentas.Clone())
         Assert.Equal(0, table.Count)
-        Dim tableRow = table.AddPreVentasRow(Guid.NewGuid(), Guid.NewGuid(), Guid.NewGuid(), 3, 2, 9.5D, Fecha, "PC1", "op1")
+        Dim tableRow = AddFullRow(table)
         Assert.Equal(3, tableRow.Cantidad)
         Assert.Same(tableRow, table.FindById(tableRow.Id))
     End Sub
@@ -194,7 +199,7 @@ Public Class PreVentasDataSetTests
                      tableType.Attributes.Cast(Of XmlSchemaAttribute).Single(Function(a) a.Name = "tableTypeName").FixedValue)
 
         Dim table As New PreVentasDataSet.PreVentasDataTable()
-        table.AddPreVentasRow(Guid.NewGuid(), Guid.NewGuid(), Guid.NewGuid(), 3, 2, 9.5D, Fecha, "PC1", "op1")
+        AddFullRow(table)
         AssertSameRows(table, XmlRoundTrip(table))
     End Sub
 
@@ -209,7 +214,7 @@ Public Class PreVentasDataSetTests
         Next
 
         Dim table As New PreVentasDataSet.PreVentasDataTable()
-        table.AddPreVentasRow(Guid.NewGuid(), Guid.NewGuid(), Guid.NewGuid(), 3, 2, 9.5D, Fecha, "PC1", "op1")
+        AddFullRow(table)
         Dim tableBack = Assert.IsType(Of PreVentasDataSet.PreVentasDataTable)(FormatterRoundTrip(table))
         AssertSameRows(table, tableBack)
         Assert.Equal(3, tableBack(0).Cantidad)
